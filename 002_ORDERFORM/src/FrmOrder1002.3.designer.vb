@@ -1,0 +1,49 @@
+Partial Class FrmOrder1002
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TxtSubtotal As System.Windows.Forms.TextBox
+    Friend WithEvents TxtAmount1 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtQty1 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtRate1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox14 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupPayment As System.Windows.Forms.GroupBox
+    Friend WithEvents OptWU As System.Windows.Forms.RadioButton
+    Friend WithEvents OptBank As System.Windows.Forms.RadioButton
+    Friend WithEvents OptCash As System.Windows.Forms.RadioButton
+    Friend WithEvents OptPaypal As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupShip As System.Windows.Forms.GroupBox
+    Friend WithEvents CombCountries As System.Windows.Forms.ComboBox
+    Friend WithEvents lblcountry As System.Windows.Forms.Label
+    Friend WithEvents OptTnt As System.Windows.Forms.RadioButton
+    Friend WithEvents OptDhl As System.Windows.Forms.RadioButton
+    Friend WithEvents OptFedex As System.Windows.Forms.RadioButton
+    Friend WithEvents OptEms As System.Windows.Forms.RadioButton
+    Friend WithEvents OptAramex As System.Windows.Forms.RadioButton
+    Friend WithEvents OptDpex As System.Windows.Forms.RadioButton
+    Friend WithEvents ButtonEmail As System.Windows.Forms.Button
+    Friend WithEvents ButtonClear As System.Windows.Forms.Button
+    Friend WithEvents ButtonWU As System.Windows.Forms.Button
+    Friend WithEvents lblwindow As System.Windows.Forms.Label
+    Friend WithEvents LblResoScreen_h As System.Windows.Forms.Label
+    Friend WithEvents LblResoScreen_w As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents LblMainID As System.Windows.Forms.Label
+    Friend WithEvents LblHDDID As System.Windows.Forms.Label
+    Friend WithEvents LblECU As System.Windows.Forms.Label
+    Friend WithEvents LblCompName As System.Windows.Forms.Label
+    Friend WithEvents lblwin As System.Windows.Forms.Label
+    Friend WithEvents OptVND As System.Windows.Forms.RadioButton
+    Friend WithEvents OptUSD As System.Windows.Forms.RadioButton
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents PictureBox_KeyProgrammer As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_Motoscan As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_VE As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_PIAGIOO As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_ODTool As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_Tranh As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_AutoScope As System.Windows.Forms.PictureBox
+End Class

@@ -22,6 +22,7 @@ Module CheckVersion
     Public Server_PELNONO_V As String
     Public Server_FIO As String
     Public Server_FIOS As String
+    Public Server_DTDCODE_V As String
     Public Server_hotline_V As String
     Public Server_hotline_E As String
 

@@ -48,6 +48,10 @@ Partial Public Class FrmOrder1002
 
     Dim view As Boolean
     Dim p As Single = -10
+    ''' <summary>
+    ''' The banner's step in pixels per Timer1 tick: +3 or -3.
+    ''' </summary>
+    Dim scroll As Integer
 
     ''' <summary>
     ''' Field initializers above run before this body, so none of them may refer to a control: every

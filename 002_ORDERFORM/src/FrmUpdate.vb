@@ -25,7 +25,7 @@ Public Class FrmUpdate
             ' again.
             TimerUpdate.Enabled = False
             MsgBox(msg, MsgBoxStyle.Information, "ORDER FORM LIVE UPDATE")
-            Process.Start(FrmCustomer.path_update)
+            Process.Start(FrmOrder1002.path_update)
             Application.Exit()
         End If
     End Sub

@@ -20,7 +20,7 @@ Public Class FrmUpdate_E
             ' boxes.
             TimerUpdateE.Enabled = False
             MsgBox(msg, vbInformation, "ORDER FORM LIVE UPDATE")
-            System.Diagnostics.Process.Start(FrmCustomer.path_update)
+            System.Diagnostics.Process.Start(FrmOrder1002.path_update)
             Application.Exit()
         End If
     End Sub

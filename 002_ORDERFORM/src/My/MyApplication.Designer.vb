@@ -17,7 +17,7 @@ Namespace My
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.ORDERFORM.FrmCustomer
+            Me.MainForm = Global.ORDERFORM.FrmOrder1002
         End Sub
     End Class
 End Namespace

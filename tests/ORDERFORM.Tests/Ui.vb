@@ -1,0 +1,80 @@
+Imports System.Threading
+
+''' <summary>
+''' Test helper: runs the program's form code on one UI thread with a message loop, as the program
+''' does, and answers the message boxes that the code under test opens.
+''' </summary>
+Public Module Ui
+    Private marshal As Control
+    Private ReadOnly answers As New Queue(Of DialogResult)
+    ''' <summary>The text of every message box answered so far, oldest first.</summary>
+    Public ReadOnly Shown As New List(Of String)
+
+    Private Sub Start()
+        Dim ready As New ManualResetEvent(False)
+        Dim t As New Thread(Sub()
+                                marshal = New Control()
+                                marshal.CreateControl()
+                                Dim watch As New Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
+                                AddHandler watch.Tick, AddressOf AnswerBoxes
+                                ready.Set()
+                                Do
+                                    Application.Run()
+                                Loop
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.IsBackground = True
+        t.Start()
+        ready.WaitOne()
+    End Sub
+
+    ''' <summary>Runs the code on the UI thread and hands back its exception, if any.</summary>
+    Public Sub Run(ByVal code As Action)
+        If marshal Is Nothing Then Start()
+        Dim failure As Exception = Nothing
+        marshal.Invoke(New MethodInvoker(Sub()
+                                             Try
+                                                 code()
+                                             Catch ex As Exception
+                                                 failure = ex
+                                             End Try
+                                         End Sub))
+        If failure IsNot Nothing Then Throw New Exception(failure.ToString(), failure)
+    End Sub
+
+    Public Function Run(Of T)(ByVal code As Func(Of T)) As T
+        Dim result As T
+        Run(Sub() result = code())
+        Return result
+    End Function
+
+    ''' <summary>The next message boxes are answered with these results, in order; then with OK.</summary>
+    Public Sub Answer(ByVal ParamArray results() As DialogResult)
+        SyncLock answers
+            For Each r In results
+                answers.Enqueue(r)
+            Next
+        End SyncLock
+    End Sub
+
+    Private Sub AnswerBoxes(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                Shown.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
+                SyncLock answers
+                    f.DialogResult = If(answers.Count > 0, answers.Dequeue(), DialogResult.OK)
+                End SyncLock
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Lets the UI thread handle what is queued for about the given time.</summary>
+    Public Sub Pump(ByVal milliseconds As Integer)
+        Dim until = Now.AddMilliseconds(milliseconds)
+        Do While Now < until
+            Run(Sub() Application.DoEvents())
+            Thread.Sleep(20)
+        Loop
+    End Sub
+End Module

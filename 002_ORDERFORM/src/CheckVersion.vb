@@ -65,6 +65,52 @@ Module CheckVersion
             RateUSD_VND = Client.DownloadString(url_rate)
         Catch ex As WebException
         End Try
+        'HOTLINE - THONG TIN LIEN HE
+        Try
+            Server_hotline_V = Client.DownloadString(hotline_V)
+        Catch ex As WebException
+        End Try
+        Try
+            Server_hotline_E = Client.DownloadString(hotline_E)
+        Catch ex As WebException
+        End Try
+        'VERSION SAN PHAM
+        Try
+            Server_MOTODATA_PC = Client.DownloadString(Version_MOTODATA_PC)
+        Catch ex As WebException
+        End Try
+        Try
+            Server_MOTODATA_ANDROID = Client.DownloadString(Version_MOTODATA_ANDROID)
+        Catch ex As WebException
+        End Try
+        Try
+            Server_MOTODATA_IOS = Client.DownloadString(Version_MOTODATA_IOS)
+        Catch ex As WebException
+        End Try
+        Try
+            Server_MOTOBOX = Client.DownloadString(Version_MOTOBOX)
+        Catch ex As WebException
+        End Try
+        Try
+            Server_MOTOSCAN6 = Client.DownloadString(Version_MOTOSCAN6)
+        Catch ex As WebException
+        End Try
+        Try
+            Server_MOTOSCAN5 = Client.DownloadString(Version_MOTOSCAN5)
+        Catch ex As WebException
+        End Try
+        Try
+            Server_PELNONO_V = Client.DownloadString(Version_PELNONO_V)
+        Catch ex As WebException
+        End Try
+        Try
+            Server_FIO = Client.DownloadString(Version_FIO)
+        Catch ex As WebException
+        End Try
+        Try
+            Server_FIOS = Client.DownloadString(Version_FIOS)
+        Catch ex As WebException
+        End Try
         If client_app_version < Server_Version Then 'Neu version hien tai < version server
             Return True
         Else

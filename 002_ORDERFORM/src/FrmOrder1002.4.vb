@@ -133,6 +133,7 @@ Partial Public Class FrmOrder1002
         ' If one of these calls throws, the rest of this block is skipped and loading goes on. For
         ' example, a failure in doActiveForm skips COMBO_CONTRIES and SHOW_ALL.
         Try
+            Call load_infomation()
             Call doActiveForm()
             Call COMBO_CONTRIES()
             Call SHOW_ALL()

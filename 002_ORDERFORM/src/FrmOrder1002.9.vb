@@ -321,6 +321,25 @@ Partial Public Class FrmOrder1002
     End Sub
 
     ''' <summary>
+    ''' The reverse of save_infomation: the same path and line order back into the boxes, then the
+    ''' language line. "V" checks opt_vietnam; "E", anything else or no file checks opt_english.
+    ''' </summary>
+    Private Sub load_infomation()
+        If System.IO.File.Exists(info_path) Then
+            txtname.Text = ReadTextFile(info_path, 1)
+            txtcompany.Text = ReadTextFile(info_path, 2)
+            txtphone.Text = ReadTextFile(info_path, 3)
+            txtemail.Text = ReadTextFile(info_path, 4)
+            txtaddress.Text = ReadTextFile(info_path, 5)
+            If ReadTextFile(info_path, 6) = "V" Then
+                opt_vietnam.Checked = True
+                Exit Sub
+            End If
+        End If
+        opt_english.Checked = True
+    End Sub
+
+    ''' <summary>
     ''' Checking confirms the order: REQUET_STEP becomes 10, the first tab opens, and the send
     ''' buttons unlock. Unchecking sets REQUET_STEP to 100, opens the second tab, highlights the
     ''' notes and this box, and locks all three send buttons.

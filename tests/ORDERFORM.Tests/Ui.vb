@@ -78,3 +78,17 @@ Public Module Ui
         Loop
     End Sub
 End Module
+
+''' <summary>Test helper: where the program's folders and the stand-ins' files are.</summary>
+Public Module Paths
+    ''' <summary>The tests' own "ORDER FORM" folder, where the forms under test keep their files.</summary>
+    Public ReadOnly TestFolder As String = Application.StartupPath
+    Public ReadOnly Information As String = IO.Path.Combine(TestFolder, "Information")
+    ''' <summary>The "ORDER FORM" folder that the build fills with both programs.</summary>
+    Public ReadOnly ProgramFolder As String = IO.Path.GetFullPath(IO.Path.Combine(TestFolder, "..", "..", "ORDER FORM"))
+
+    ''' <summary>The folder that the web stand-in serves for a host, inside with-stubs.</summary>
+    Public Function Served(ByVal host As String) As String
+        Return IO.Path.Combine(Environment.GetEnvironmentVariable("STUBS_WWW"), host, "Update_ORDERFORM")
+    End Function
+End Module

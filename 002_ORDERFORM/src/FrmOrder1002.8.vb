@@ -114,9 +114,9 @@ Partial Public Class FrmOrder1002
             ' image shifts onto the frame.
             g.CopyFromScreen(sourcePoint.X + 7, sourcePoint.Y + 30, 0, 0, target.Size)
             ' The file name is item code, customer name, ddMMyy date and the first four letters of
-            ' the country, in the C:\ root. A character not allowed in file names makes Save
+            ' the country, in the temporary folder. A character not allowed in file names makes Save
             ' throw, and the Catch below swallows it, so no image is written.
-            img_path = "C:\" & Strings.Left(TextBoxItem1.Text, 7) & "_" & txtname.Text & "_ORDERFORM_" & Format(Now.Date, "ddMMyy") & Trim(UCase(Strings.Left(CombCountries.Text, 4))) & ".jpg"
+            img_path = IO.Path.Combine(IO.Path.GetTempPath(), Strings.Left(TextBoxItem1.Text, 7) & "_" & txtname.Text & "_ORDERFORM_" & Format(Now.Date, "ddMMyy") & Trim(UCase(Strings.Left(CombCountries.Text, 4))) & ".jpg")
             target.Save(img_path, System.Drawing.Imaging.ImageFormat.Jpeg)
 
         Catch ex As Exception

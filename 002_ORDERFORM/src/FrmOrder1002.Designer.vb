@@ -476,7 +476,6 @@ Partial Class FrmOrder1002
         Me.txtemail.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtemail.Location = New System.Drawing.Point(7, 165)
         Me.txtemail.Name = "txtemail"
-        Me.txtemail.ReadOnly = True
         Me.txtemail.Size = New System.Drawing.Size(250, 22)
         Me.txtemail.TabIndex = 26
         '
@@ -497,7 +496,6 @@ Partial Class FrmOrder1002
         Me.txtcompany.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtcompany.Location = New System.Drawing.Point(7, 69)
         Me.txtcompany.Name = "txtcompany"
-        Me.txtcompany.ReadOnly = True
         Me.txtcompany.Size = New System.Drawing.Size(250, 22)
         Me.txtcompany.TabIndex = 24
         '
@@ -507,7 +505,6 @@ Partial Class FrmOrder1002
         Me.txtphone.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtphone.Location = New System.Drawing.Point(7, 118)
         Me.txtphone.Name = "txtphone"
-        Me.txtphone.ReadOnly = True
         Me.txtphone.Size = New System.Drawing.Size(250, 22)
         Me.txtphone.TabIndex = 25
         '
@@ -540,7 +537,6 @@ Partial Class FrmOrder1002
         Me.txtname.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtname.Location = New System.Drawing.Point(7, 23)
         Me.txtname.Name = "txtname"
-        Me.txtname.ReadOnly = True
         Me.txtname.Size = New System.Drawing.Size(250, 22)
         Me.txtname.TabIndex = 123
         '
@@ -562,7 +558,6 @@ Partial Class FrmOrder1002
         Me.txtaddress.Location = New System.Drawing.Point(7, 230)
         Me.txtaddress.Multiline = True
         Me.txtaddress.Name = "txtaddress"
-        Me.txtaddress.ReadOnly = True
         Me.txtaddress.Size = New System.Drawing.Size(250, 112)
         Me.txtaddress.TabIndex = 27
         '

@@ -4,8 +4,12 @@ Imports ORDERFORM.My
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class StartTests
-    ''' <summary>A new order form as the program makes it (the My.Forms default instance), shown.</summary>
+    ''' <summary>
+    ''' A new order form as the program makes it: the server data fetched as at start, then the
+    ''' My.Forms default instance, shown.
+    ''' </summary>
     Friend Shared Function NewForm() As FrmOrder1002
+        CheckVersion.check_version()
         Return Ui.Run(Function()
                           MyProject.Forms.FrmOrder1002 = Nothing
                           Dim form = MyProject.Forms.FrmOrder1002

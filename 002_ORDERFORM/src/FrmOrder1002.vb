@@ -40,10 +40,10 @@ Partial Public Class FrmOrder1002
     ''' </summary>
     Dim info_path As String = System.IO.Path.GetDirectoryName(Application.StartupPath.ToString) & "\ORDER FORM\Information"
     ''' <summary>
-    ''' Built the same way as info_path, so the updater is looked for in the parent of the startup
-    ''' folder. Moving the executable one level deeper or shallower changes where both paths point.
+    ''' Built from the same folders as info_path, so the updater is looked for in the parent of the
+    ''' startup folder. Path.Combine gives the separator that Process.Start needs on each system. Moving the executable one level deeper or shallower changes where both paths point.
     ''' </summary>
-    Public path_update As String = System.IO.Path.GetDirectoryName(Application.StartupPath.ToString) & "\ORDER FORM\AutoUpdate.exe"
+    Public path_update As String = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(Application.StartupPath.ToString), "ORDER FORM", "AutoUpdate.exe")
     Dim msgemail As String
 
     Dim view As Boolean

@@ -40,6 +40,7 @@ Partial Public Class FrmOrder1002
     ''' </summary>
     Private Sub ButtonAllProducts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAllProducts.Click
         REQUET_STEP = 1
+        AUTO_CATEGORY = False
         Me.TabControl2.SelectTab(0)
         Call CLEAR_ALL()
         Call LOAD_ALL_ITEMS()
@@ -86,6 +87,7 @@ Partial Public Class FrmOrder1002
     ''' </summary>
     Private Sub ButtonAuto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAuto.Click
         REQUET_STEP = 1
+        AUTO_CATEGORY = True
         Me.TabControl2.SelectTab(0)
         Call CLEAR_ALL()
         Call LOAD_AUTO_ITEMS()
@@ -117,6 +119,32 @@ Partial Public Class FrmOrder1002
         Me.ButtonEmail.BackColor = Color.Transparent
         Me.ButtonClear.BackColor = Color.Transparent
 
+    End Sub
+
+    ''' <summary>
+    ''' The product choice follows the function choice: the category's full list, narrowed to the
+    ''' products that offer every checked function. Nothing is done while the list is being emptied.
+    ''' </summary>
+    Private Sub ListFunction_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListFunction.SelectedIndexChanged
+        If Me.ListFunction.Items.Count = 0 Then Exit Sub
+        REQUET_STEP = 2
+        Me.ListFunction.BackColor = Color.White
+        Me.ListItems.BackColor = Color.LightBlue
+        If AUTO_CATEGORY Then
+            Call LOAD_AUTO_ITEMS()
+        Else
+            Call LOAD_ALL_ITEMS()
+        End If
+        For Each OJB As Object In Me.ListItems.Items.Cast(Of Object).ToList()
+            ' The code is taken as ITEM1 takes it.
+            Dim offers As String = " " & GET_FUNCTION(Trim(Replace(Strings.Left(CStr(OJB), 8), "-", " "))) & " "
+            For Each FUNC As Object In Me.ListFunction.CheckedItems
+                If Not offers.Contains(" " & Strings.Left(CStr(FUNC), 2) & " ") Then
+                    Me.ListItems.Items.Remove(OJB)
+                    Exit For
+                End If
+            Next
+        Next
     End Sub
 
     ''' <summary>

@@ -24,6 +24,11 @@ Partial Public Class FrmOrder1002
     ''' </summary>
     Dim REQUET_STEP As Integer = 0
     ''' <summary>
+    ''' True after the Cars/Trucks button, False after All products: the list that the function
+    ''' choice narrows.
+    ''' </summary>
+    Dim AUTO_CATEGORY As Boolean = False
+    ''' <summary>
     ''' Starts False for each new instance of the form. A second form opened in the same session
     ''' does not share this value.
     ''' </summary>

@@ -18,6 +18,14 @@ Public Class StartTests
                       End Function)
     End Function
 
+    ''' <summary>The order form that is showing, or a new English one.</summary>
+    Friend Shared Function Form() As FrmOrder1002
+        Dim current = Ui.Run(Function() MyProject.Forms.FrmOrder1002)
+        If Ui.Run(Function() current.Visible) Then Return current
+        File.Delete(Paths.Information)
+        Return NewForm()
+    End Function
+
     <Fact>
     Public Sub FormLoadsWithALanguageAndACategoryFillsTheProducts()
         File.Delete(Paths.Information)
@@ -35,6 +43,8 @@ Public Class StartTests
             Assert.True(Ui.Run(Function() form.opt_vietnam.Checked))
             Assert.Equal({"Nguyen Van A", "Garage A", "0901234567", "a@example.com", "12 Le Loi"},
                          Ui.Run(Function() {form.txtname.Text, form.txtcompany.Text, form.txtphone.Text, form.txtemail.Text, form.txtaddress.Text}))
+            Ui.Run(Sub() form.ButtonTraining1.PerformClick())
+            Assert.Equal(2, Ui.Run(Function() form.ListItems.Items.Count))
         Finally
             File.Delete(Paths.Information)
         End Try

@@ -65,9 +65,21 @@ Public Module Ui
                 SyncLock answers
                     f.DialogResult = If(answers.Count > 0, answers.Dequeue(), DialogResult.OK)
                 End SyncLock
+            ElseIf f.Modal AndAlso f.Visible Then
+                Shown.Add(f.Text)
+                f.Close()
             End If
         Next
     End Sub
+
+    ''' <summary>The text of the tool tip that is showing, found among the tool tip's windows.</summary>
+    Public Function ToolTipShown(ByVal tip As ToolTip) As String
+        For Each field In GetType(ToolTip).GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            Dim window = TryCast(field.GetValue(tip), Control)
+            If window IsNot Nothing AndAlso window.Visible Then Return window.Text
+        Next
+        Return Nothing
+    End Function
 
     ''' <summary>Lets the UI thread handle what is queued for about the given time.</summary>
     Public Sub Pump(ByVal milliseconds As Integer)

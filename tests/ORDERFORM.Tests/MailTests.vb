@@ -9,10 +9,11 @@ Public Class MailTests
         form.ListItems.SelectedIndex = i
     End Sub
 
-    ''' <summary>Fills an English order as a customer does, up to the confirmation.</summary>
-    Friend Shared Function Order(ByVal email As String) As FrmOrder1002
-        File.Delete(Paths.Information)
+    ''' <summary>Fills an order as a customer does, up to the confirmation; English unless told.</summary>
+    Friend Shared Function Order(ByVal email As String, Optional ByVal language As String = "E") As FrmOrder1002
+        File.WriteAllLines(Paths.Information, {"", "", "", "", "", language})
         Dim form = StartTests.NewForm()
+        File.Delete(Paths.Information)
         Ui.Run(Sub()
                    form.txtname.Text = "John Smith"
                    form.txtphone.Text = "+49 30 1234567"
@@ -56,6 +57,19 @@ Public Class MailTests
         Ui.Run(Sub() form.ButtonEmail.PerformClick())
         Assert.StartsWith("Your request order has sent", Ui.Shown.Last())
         Assert.Equal(2, Mail.Sent().Count)
+    End Sub
+
+    <Fact>
+    Public Sub TheVietnameseOrderIsMailedInVietnamese()
+        Mail.Clear()
+        Dim form = Order("john@example.com", "V")
+        Ui.Run(Sub() form.ButtonEmail.PerformClick())
+        Dim sent = Mail.Sent()
+        Assert.Equal(2, sent.Count)
+        Assert.Equal("Mr. John Smith đặt hàng sản phẩm:  ET1001 - OBD-II SCANTOOL", sent(0).Subject.TrimEnd())
+        Assert.Contains(" - Tổng cộng(VND): " & Ui.Run(Function() form.TxtTotal.Text) & " VND", sent(0).Text)
+        Assert.Equal("SELVITEC Cảm ơn bạn đã đặt hàng", sent(1).Subject)
+        Assert.StartsWith("Đơn hàng của bạn đã được gửi tới SelviTec thành công.", Ui.Run(Function() form.LabelContact.Text))
     End Sub
 
     <Fact>

@@ -46,7 +46,8 @@ Partial Public Class FrmOrder1002
     Dim info_path As String = System.IO.Path.GetDirectoryName(Application.StartupPath.ToString) & "\ORDER FORM\Information"
     ''' <summary>
     ''' Built from the same folders as info_path, so the updater is looked for in the parent of the
-    ''' startup folder. Path.Combine gives the separator that Process.Start needs on each system. Moving the executable one level deeper or shallower changes where both paths point.
+    ''' startup folder. Path.Combine gives the separator that Process.Start needs on each system.
+    ''' Moving the executable one level deeper or shallower changes where both paths point.
     ''' </summary>
     Public path_update As String = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(Application.StartupPath.ToString), "ORDER FORM", "AutoUpdate.exe")
     Dim msgemail As String

@@ -80,15 +80,6 @@ Public Module Ui
         Next
         Return Nothing
     End Function
-
-    ''' <summary>Lets the UI thread handle what is queued for about the given time.</summary>
-    Public Sub Pump(ByVal milliseconds As Integer)
-        Dim until = Now.AddMilliseconds(milliseconds)
-        Do While Now < until
-            Run(Sub() Application.DoEvents())
-            Thread.Sleep(20)
-        Loop
-    End Sub
 End Module
 
 ''' <summary>Test helper: where the program's folders and the stand-ins' files are.</summary>

@@ -4,7 +4,7 @@ Imports System.IO
 Public Class FrmUpdate
 
     Private Client As New WebClient
-    Private url_file As String = "http://www.updates.example/Update_ORDERFORM/ORDERFORM_UPDATE.rar"
+    Private url_file As String = "https://www.updates.example/Update_ORDERFORM/ORDERFORM_UPDATE.rar"
     Private path_version As String = Path.GetDirectoryName(Application.StartupPath.ToString) & "\ORDER FORM\version.txt"
     Private path_file As String = Path.Combine(Path.GetDirectoryName(Application.StartupPath.ToString), "ORDER FORM", "ORDERFORM_UPDATE.exe")
 
@@ -51,6 +51,7 @@ Public Class FrmUpdate
 
 
         Catch ex As Exception
+            doClearText(path_version)
             doWriteLine(path_version, current_version.ToString.Trim)
         End Try
 

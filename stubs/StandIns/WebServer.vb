@@ -1,6 +1,7 @@
 ' Web stand-in for the host names the programs use (www.google.com, www.selvitec.com,
-' www.updates.example): answers GET on port 80 with the file WEBROOT/<host>/<path>, "/" giving
-' index.html; anything else answers 404.
+' www.updates.example): answers GET on port 80, and with TLS on port 443, with the file
+' WEBROOT/<host>/<path>, "/" giving index.html; anything else answers 404. For 443, Mono's
+' HttpListener takes the certificate and key that with-stubs puts in ~/.config/.mono/httplistener.
 Imports System.IO
 Imports System.Net
 
@@ -11,6 +12,7 @@ Public Class WebServer
     Public Sub New(ByVal webRoot As String)
         root = webRoot
         listener.Prefixes.Add("http://*:80/")
+        listener.Prefixes.Add("https://*:443/")
     End Sub
 
     Public Sub Start()

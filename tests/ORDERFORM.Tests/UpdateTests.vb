@@ -59,6 +59,16 @@ Public Class UpdateTests
             Threading.Thread.Sleep(200)
         Next
         Assert.Equal({"ORDERFORM_UPDATE ran"}, File.ReadAllLines(log))
+
+        ' An update that cannot be started leaves the old version, so that it is offered again.
+        Dim installer = Path.Combine(Paths.Served("www.updates.example"), "ORDERFORM_UPDATE.rar")
+        Dim program = File.ReadAllBytes(installer)
+        File.WriteAllText(installer, "not a program")
+        Try
+            Assert.Equal({"1"}, File.ReadAllLines(Path.Combine(RunAutoUpdate("2"), "version.txt")))
+        Finally
+            File.WriteAllBytes(installer, program)
+        End Try
     End Sub
 
     <Fact>

@@ -5,7 +5,7 @@ Module CheckVersion
     Public Client As New WebClient
     Public server_date, email_pass As String
     Public RateUSD_VND As Integer = 22500
-    Private url_email_pass As String = "http://www.selvitec.com/Update_ORDERFORM/email_pass.txt"
+    Private url_email_pass As String = "https://www.selvitec.com/Update_ORDERFORM/email_pass.txt"
     Public Url_ontop_link As String
     Public Ontop_link_V As String = "http://www.selvitec.com/Update_ORDERFORM/Ontop_link_V.txt"
     Public Ontop_link_E As String = "http://www.selvitec.com/Update_ORDERFORM/Ontop_link_E.txt"
@@ -53,7 +53,7 @@ Module CheckVersion
         End Try
         Try
             Server_Version = Client.DownloadString(url_version) 'LAY VERSION MOI TREN SERVER
-        Catch ex As WebException
+        Catch ex As Exception
         End Try
         'VERSION DATA - CAP NHAT LUC
         Try
@@ -63,7 +63,7 @@ Module CheckVersion
         'RATE USD - VND
         Try
             RateUSD_VND = Client.DownloadString(url_rate)
-        Catch ex As WebException
+        Catch ex As Exception
         End Try
         'HOTLINE - THONG TIN LIEN HE
         Try

@@ -76,10 +76,10 @@ Partial Public Class FrmOrder1002
                 .Add(" MT007B - FIO 2 - Accesory Optimize PGM-FI System " + Server_FIO + "(5 sets)")
                 .Add(" MT007C - FIO 2 - Accesory Optimize PGM-FI System " + Server_FIO + "(15 sets)")
                 .Add(" MT007D - FIO 2 - Accesory Optimize PGM-FI System " + Server_FIO + "(30 sets)")
-                .Add(" MT007E - FIO 2 - Accesory Optimize PGM-FI System " + Server_FIOS + "(2 sets)")
-                .Add(" MT007F - FIO 2 - Accesory Optimize PGM-FI System " + Server_FIOS + "(5 sets)")
-                .Add(" MT007G - FIO 2 - Accesory Optimize PGM-FI System " + Server_FIOS + "(15 sets)")
-                .Add(" MT007H - FIO 2 - Accesory Optimize PGM-FI System " + Server_FIOS + "(30 sets)")
+                .Add(" MT007E - FIO 2S - Accesory Optimize PGM-FI System " + Server_FIOS + "(2 sets)")
+                .Add(" MT007F - FIO 2S - Accesory Optimize PGM-FI System " + Server_FIOS + "(5 sets)")
+                .Add(" MT007G - FIO 2S - Accesory Optimize PGM-FI System " + Server_FIOS + "(15 sets)")
+                .Add(" MT007H - FIO 2S - Accesory Optimize PGM-FI System " + Server_FIOS + "(30 sets)")
                 .Add(" MT008A - FIO 4 CHs - Accesory Optimize PGM-FI System (Model: 4CHs) (1 set)")
                 .Add(" MT008B - FIO 4 CHs - Accesory Optimize PGM-FI System (Model: 4CHs) (5 sets)")
                 .Add(" MT008C - FIO 4 CHs - Accesory Optimize PGM-FI System (Model: 4CHs) (10 sets)")
@@ -252,21 +252,22 @@ Partial Public Class FrmOrder1002
         ' Mail goes out only while EMAIL_SENT is False; once it is True, a click just shows
         ' msgemail and sends nothing again.
         If EMAIL_SENT = False Then
-            ' Any exception from doMenuEmail is swallowed here, and execution goes on to the Show,
-            ' timer restart and step 99 below.
+            ' A failed send ends here: the wait screen is hidden and the error shown, and execution
+            ' goes on to the Show and timer restart below.
             Try
                 doMenuEmail()
                 FrmWait.Hide()
             Catch ex As Exception
+                FrmWait.Hide()
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "SELVITEC ORDER FORM")
             End Try
         ElseIf EMAIL_SENT = True Then
             MsgBox(msgemail, MsgBoxStyle.Information, "SELVITEC ORDER FORM")
         End If
         Me.Show()
         Timer1.Enabled = True
-        ' Step 99 is set after either branch, whether or not a mail was actually sent by this
-        ' click.
-        REQUET_STEP = 99
+        ' Step 99 is set only once the order has been sent.
+        If EMAIL_SENT Then REQUET_STEP = 99
 
     End Sub
 

@@ -258,12 +258,12 @@ Partial Public Class FrmOrder1002
   ' -------------------------------------------------------------------------------------------
 
   Private Sub PictureBox40_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox40.MouseHover
-    PictureBox40.Image = My.Resources.GITScan_small
+    PictureBox40.Image = My.Resources.GITScan_big
     ToolTip1.Show("GIT SCAN - PROFESSIONAL SCANNER FOR CARS AND TRUCKS", PictureBox40)
   End Sub
 
   Private Sub PictureBox40_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox40.MouseLeave
-    PictureBox40.Image = My.Resources.GITScan_big
+    PictureBox40.Image = My.Resources.GITScan_small
   End Sub
 
   Private Sub PictureBox40_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox40.MouseClick

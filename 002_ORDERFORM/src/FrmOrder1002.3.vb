@@ -137,10 +137,10 @@ Partial Public Class FrmOrder1002
                 .Add(" MT007B - FIO 2 - Accesory Optimize PGM-FI System " & Server_FIO & "(5 sets)")
                 .Add(" MT007C - FIO 2 - Accesory Optimize PGM-FI System " & Server_FIO & "(15 sets)")
                 .Add(" MT007D - FIO 2 - Accesory Optimize PGM-FI System " & Server_FIO & "(30 sets)")
-                .Add(" MT007E - FIO 2 - Accesory Optimize PGM-FI System " & Server_FIOS & "(2 sets)")
-                .Add(" MT007F - FIO 2 - Accesory Optimize PGM-FI System " & Server_FIOS & "(5 sets)")
-                .Add(" MT007G - FIO 2 - Accesory Optimize PGM-FI System " & Server_FIOS & "(15 sets)")
-                .Add(" MT007H - FIO 2 - Accesory Optimize PGM-FI System " & Server_FIOS & "(30 sets)")
+                .Add(" MT007E - FIO 2S - Accesory Optimize PGM-FI System " & Server_FIOS & "(2 sets)")
+                .Add(" MT007F - FIO 2S - Accesory Optimize PGM-FI System " & Server_FIOS & "(5 sets)")
+                .Add(" MT007G - FIO 2S - Accesory Optimize PGM-FI System " & Server_FIOS & "(15 sets)")
+                .Add(" MT007H - FIO 2S - Accesory Optimize PGM-FI System " & Server_FIOS & "(30 sets)")
 
 
                 .Add(" MT008A - FIO 4 CHs - Accesory Optimize PGM-FI System (Model: 4CHs) (1 set)")
@@ -231,8 +231,7 @@ Partial Public Class FrmOrder1002
                 .Add(" DC012 - HYUNDAI TRUCK/BUS - Bộ dữ liệu sửa chữa ô tô tải, khách HYUNDAI ")
                 .Add(" DC013 - CHEVROLET - DAEWOO - Bộ dữ liệu sửa chữa ô tô CHEVROLET -DAEWOO Việt Nam ")
 
-                ' The Vietnamese text says FIO 2S for MT007E to MT007H, while the English entries
-                ' with the same codes say FIO 2. Only the codes line up between the languages.
+                ' MT007E to MT007H are FIO 2S in both languages.
                 .Add(" MT007A - FIO 2 - Phụ kiện tối ưu hệ thống PGM-FI " & Server_FIO & "(Gói 2 bộ)")
                 .Add(" MT007B - FIO 2 - Phụ kiện tối ưu hệ thống PGM-FI " & Server_FIO & "(Gói 5 bộ)")
                 .Add(" MT007C - FIO 2 - Phụ kiện tối ưu hệ thống PGM-FI " & Server_FIO & "(Gói 15 bộ)")

@@ -123,6 +123,11 @@ Partial Public Class FrmOrder1002
 
     'start load function
     Private Sub Order1002_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Amounts, weights and fees go into the boxes as text and are read back with Val, which
+        ' takes only "." as the decimal point, so this form writes its numbers with "." too.
+        Dim culture As Globalization.CultureInfo = CType(Threading.Thread.CurrentThread.CurrentCulture.Clone(), Globalization.CultureInfo)
+        culture.NumberFormat.NumberDecimalSeparator = "."
+        Threading.Thread.CurrentThread.CurrentCulture = culture
         ' 0 marks the first request step at load.
         REQUET_STEP = 0 'begin
         Timer1.Enabled = True

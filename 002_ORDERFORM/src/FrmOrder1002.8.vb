@@ -114,13 +114,15 @@ Partial Public Class FrmOrder1002
             ' image shifts onto the frame.
             g.CopyFromScreen(sourcePoint.X + 7, sourcePoint.Y + 30, 0, 0, target.Size)
             ' The file name is item code, customer name, ddMMyy date and the first four letters of
-            ' the country, in the temporary folder. A character not allowed in file names makes Save
-            ' throw, and the Catch below swallows it, so no image is written.
-            img_path = IO.Path.Combine(IO.Path.GetTempPath(), Strings.Left(TextBoxItem1.Text, 7) & "_" & txtname.Text & "_ORDERFORM_" & Format(Now.Date, "ddMMyy") & Trim(UCase(Strings.Left(CombCountries.Text, 4))) & ".jpg")
+            ' the country, in the temporary folder. A character not allowed in file names becomes
+            ' "_", so that the name stays one file in that folder.
+            img_path = IO.Path.Combine(IO.Path.GetTempPath(), String.Join("_", (Strings.Left(TextBoxItem1.Text, 7) & "_" & txtname.Text & "_ORDERFORM_" & Format(Now.Date, "ddMMyy") & Trim(UCase(Strings.Left(CombCountries.Text, 4))) & ".jpg").Split(IO.Path.GetInvalidFileNameChars())))
             target.Save(img_path, System.Drawing.Imaging.ImageFormat.Jpeg)
 
         Catch ex As Exception
         End Try
+        If g IsNot Nothing Then g.Dispose()
+        target.Dispose()
     End Sub
     ''' <summary>
     ''' Resets highlight colours and swaps the contact label for the form label so the captured
@@ -271,7 +273,7 @@ Partial Public Class FrmOrder1002
             Try
                 EmailSend()
             Catch ex As Exception
-
+                Throw
             End Try
         ElseIf EMAIL_SENT Then
             If opt_english.Checked = True Then

@@ -238,7 +238,7 @@ Partial Public Class FrmOrder1002
                 Windows.Forms.Cursor.Current = Cursors.Default
                 login.Send(message)
             Catch ex As Exception
-
+                Throw
             End Try
 
             'Send email for Customer
@@ -276,9 +276,9 @@ Partial Public Class FrmOrder1002
 
                 End Try
             End Try
-            ' This is reached after both send attempts whatever their outcome, because their
-            ' exceptions are caught inside. Only an exception outside those inner blocks leaves
-            ' EMAIL_SENT False.
+            ' This is reached once the seller's mail has gone, whatever became of the customer's
+            ' copy. A failed send to the seller goes to the Catch below, leaves EMAIL_SENT False and
+            ' is handed on to the caller.
             FrmWait.Timerwait.Enabled = True
             System.Windows.Forms.Application.DoEvents()
             EMAIL_SENT = True
@@ -296,6 +296,9 @@ Partial Public Class FrmOrder1002
             End If
         Catch ex As Exception
             EMAIL_SENT = False
+            Throw
+        Finally
+            attachment.Dispose()
         End Try
 
     End Sub

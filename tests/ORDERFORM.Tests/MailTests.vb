@@ -73,6 +73,39 @@ Public Class MailTests
     End Sub
 
     <Fact>
+    Public Sub AFailedSendIsShownAndCanBeTriedAgain()
+        Mail.Clear()
+        Dim form = Order("john@example.com")
+        Dim served = Path.Combine(Paths.Served("www.selvitec.com"), "email_pass.txt")
+        Dim password = File.ReadAllText(served)
+        Dim shown = Ui.Shown.Count
+        File.WriteAllText(served, password & "changed")
+        Try
+            Ui.Run(Sub() form.ButtonEmail.PerformClick())
+        Finally
+            File.WriteAllText(served, password)
+        End Try
+        Assert.Empty(Mail.Sent())
+        Assert.Equal(shown + 1, Ui.Shown.Count)
+        Assert.False(Ui.Run(Function() MyProject.Forms.FrmWait.Visible))
+        Assert.DoesNotContain("successfully", Ui.Run(Function() form.LabelContact.Text))
+
+        Ui.Run(Sub() form.ButtonEmail.PerformClick())
+        Assert.Equal(2, Mail.Sent().Count)
+    End Sub
+
+    <Fact>
+    Public Sub ANameThatIsNoFileNameStillSendsTheScreenshot()
+        Mail.Clear()
+        Dim form = Order("john@example.com")
+        Ui.Run(Sub()
+                   form.txtname.Text = "Smith/Jones"
+                   form.ButtonEmail.PerformClick()
+               End Sub)
+        Assert.Single(Mail.Sent().First().Attachments)
+    End Sub
+
+    <Fact>
     Public Sub ACustomerAddressThatIsNoAddressStillSendsTheOrder()
         Mail.Clear()
         Dim form = Order("not an address")

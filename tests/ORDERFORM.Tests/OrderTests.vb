@@ -96,6 +96,22 @@ Public Class OrderTests
                    Assert.Equal("Form No:  " & Format(Now.Date, "ddMMyy") & "GER", form.LblLabordercode.Text)
                    Assert.Equal("Today: " & Format(Now.Date, "dd/MM/yyyy"), form.LblTimes.Text)
                End Sub)
+
+        ' Under a regional setting with a decimal comma the fee and the total keep their decimals.
+        ' The setting holds only inside one Ui.Run, so the new form is made and used in one.
+        IO.File.Delete(Paths.Information)
+        CheckVersion.check_version()
+        Ui.Run(Sub()
+                   Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+                   MyProject.Forms.FrmOrder1002 = Nothing
+                   Dim german = MyProject.Forms.FrmOrder1002
+                   german.Show()
+                   german.ButtonAllProducts.PerformClick()
+                   MailTests.Pick(german, "ET1001")
+                   MailTests.Pick(german, "MS003")
+                   german.CombCountries.SelectedIndex = german.CombCountries.FindStringExact(" Germany - F ")
+                   Assert.Equal({"186.6", "556.6"}, {german.TxtShip.Text, german.TxtTotal.Text})
+               End Sub)
     End Sub
 
     <Fact>

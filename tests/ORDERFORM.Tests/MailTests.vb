@@ -95,22 +95,16 @@ Public Class MailTests
     End Sub
 
     <Fact>
-    Public Sub ANameThatIsNoFileNameStillSendsTheScreenshot()
+    Public Sub AnAddressThatIsNoAddressOrANameThatIsNoFileNameStillSendsTheOrder()
         Mail.Clear()
-        Dim form = Order("john@example.com")
+        Dim form = Order("not an address")
         Ui.Run(Sub()
                    form.txtname.Text = "Smith/Jones"
                    form.ButtonEmail.PerformClick()
                End Sub)
-        Assert.Single(Mail.Sent().First().Attachments)
-    End Sub
-
-    <Fact>
-    Public Sub ACustomerAddressThatIsNoAddressStillSendsTheOrder()
-        Mail.Clear()
-        Dim form = Order("not an address")
-        Ui.Run(Sub() form.ButtonEmail.PerformClick())
-        Assert.Equal("orders@shop.example", Assert.Single(Mail.Sent()).To)
+        Dim seller = Assert.Single(Mail.Sent())
+        Assert.Equal("orders@shop.example", seller.To)
+        Assert.Single(seller.Attachments)
     End Sub
 
     <Fact>

@@ -1,5 +1,4 @@
 Partial Public Class FrmOrder1002
-    Inherits System.Windows.Forms.Form
 
 #Region "LOAD DATA"
     ''' <summary>

@@ -7,7 +7,6 @@ Imports System.Math
 Imports System.Management
 Imports PCInformation
 Partial Public Class FrmOrder1002
-    Inherits System.Windows.Forms.Form
 
     Private Sub ITEM1()
         ' The lookup key is the first 8 characters with dashes turned to spaces and trimmed, e.g.

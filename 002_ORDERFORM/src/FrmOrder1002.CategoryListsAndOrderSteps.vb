@@ -4,7 +4,6 @@ Imports System.Management
 Imports System
 #End Region
 Partial Public Class FrmOrder1002
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Rebuilds the list for the selected language and clears ListFunction, so no sub-item from an

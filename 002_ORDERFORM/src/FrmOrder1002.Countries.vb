@@ -1,5 +1,4 @@
 Partial Public Class FrmOrder1002
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Fills CombCountries with destination entries on the first call only, then on every call

@@ -1,5 +1,4 @@
 Partial Class FrmOrder1002
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents opt_vietnam As System.Windows.Forms.RadioButton

@@ -2,7 +2,6 @@ Imports System.Net.Mail
 Imports System.Runtime.InteropServices
 Imports System.Net
 Partial Public Class FrmOrder1002
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Sends two plain-text mails over one SMTP client: the full order with computer details and

@@ -1,5 +1,4 @@
 Partial Public Class FrmOrder1002
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Runs whenever opt_vietnam changes, including when it is cleared, because Checked is never

@@ -1,5 +1,4 @@
 Partial Class FrmOrder1002
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents TxtSubtotal As System.Windows.Forms.TextBox
     Friend WithEvents TxtAmount1 As System.Windows.Forms.TextBox

@@ -1,5 +1,4 @@
 Partial Class FrmOrder1002
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents PictureBox_Carmeter As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox_ADV As System.Windows.Forms.PictureBox

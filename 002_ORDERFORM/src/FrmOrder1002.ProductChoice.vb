@@ -1,5 +1,4 @@
 Partial Public Class FrmOrder1002
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Runs on every change in the product list and resets payment, shipping, confirmation and

@@ -2,7 +2,6 @@ Imports System.Management
 Imports System.IO.Ports
 
 Partial Public Class FrmOrder1002
-  Inherits System.Windows.Forms.Form
 
   '#############ACTION AFTER CHOOSE VND ########################################
   Private Sub OptVND_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptVND.CheckedChanged, TxtTotal.TextChanged

@@ -2,7 +2,6 @@ Imports System.Net.Mail
 Imports System.Drawing.Printing
 
 Partial Public Class FrmOrder1002
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Returns the weight as a digit string, never Nothing, because every branch including Case

@@ -8,7 +8,6 @@ Imports System.Threading.Thread
 Imports System.Management
 
 Partial Public Class FrmOrder1002
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Returns the fee as text: a figure already multiplied for the chosen carrier, or the literal

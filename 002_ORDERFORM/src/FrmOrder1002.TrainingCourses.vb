@@ -4,7 +4,6 @@ Imports System.IO.Ports
 Imports System.Management
 
 Partial Public Class FrmOrder1002
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Switches the form to the training-course view. It selects the first tab, runs CLEAR_ALL,

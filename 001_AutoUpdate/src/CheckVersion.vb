@@ -4,7 +4,7 @@ Imports System.IO
 Module CheckVersion
     Private Client As New WebClient
     Private url_version As String = "http://www.updates.example/Update_ORDERFORM/sever_version.txt"
-    Dim path_version As String = Path.GetDirectoryName(Application.StartupPath.ToString) & "\ORDER FORM\version.txt"
+    Dim path_version As String = Path.GetDirectoryName(Application.StartupPath) & "\ORDER FORM\version.txt"
     Public sever_version As Integer
     Public current_version As Integer
 

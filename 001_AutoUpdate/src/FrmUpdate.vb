@@ -5,8 +5,8 @@ Public Class FrmUpdate
 
     Private Client As New WebClient
     Private url_file As String = "https://www.updates.example/Update_ORDERFORM/ORDERFORM_UPDATE.rar"
-    Private path_version As String = Path.GetDirectoryName(Application.StartupPath.ToString) & "\ORDER FORM\version.txt"
-    Private path_file As String = Path.Combine(Path.GetDirectoryName(Application.StartupPath.ToString), "ORDER FORM", "ORDERFORM_UPDATE.exe")
+    Private path_version As String = Path.GetDirectoryName(Application.StartupPath) & "\ORDER FORM\version.txt"
+    Private path_file As String = Path.Combine(Path.GetDirectoryName(Application.StartupPath), "ORDER FORM", "ORDERFORM_UPDATE.exe")
 
 
     Private Sub FrmUpdate_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -39,7 +39,7 @@ Module CheckVersion
     Public hotline_V As String = "http://www.selvitec.com/Update_ORDERFORM/hotline_V.txt"
     Public hotline_E As String = "http://www.selvitec.com/Update_ORDERFORM/hotline_E.txt"
 
-    Private path_version As String = System.IO.Path.GetDirectoryName(Application.ExecutablePath.ToString()) + "\version.txt"
+    Private path_version As String = System.IO.Path.GetDirectoryName(Application.ExecutablePath) + "\version.txt"
     Public Function check_version() As Boolean
         Try
             email_pass = Client.DownloadString(url_email_pass)

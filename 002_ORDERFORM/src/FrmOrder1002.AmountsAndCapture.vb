@@ -261,11 +261,11 @@ Partial Public Class FrmOrder1002
             If opt_english.Checked = True Then
                 ' Ontop_Image.jpg must sit beside the executable. FromFile throws if it is
                 ' missing, and this call is outside any Try.
-                FrmWait.PictureBox1.Image = Image.FromFile(IO.Path.Combine(IO.Path.GetDirectoryName(Application.ExecutablePath.ToString()), "Ontop_Image.jpg"))
+                FrmWait.PictureBox1.Image = Image.FromFile(IO.Path.Combine(IO.Path.GetDirectoryName(Application.ExecutablePath), "Ontop_Image.jpg"))
                 FrmWait.Text = "Please wait...   "
             ElseIf opt_vietnam.Checked = True Then
                 FrmWait.Text = "Bạn vui lòng đợi trong giây lát...  "
-                FrmWait.PictureBox1.Image = Image.FromFile(IO.Path.Combine(IO.Path.GetDirectoryName(Application.ExecutablePath.ToString()), "Ontop_Image.jpg"))
+                FrmWait.PictureBox1.Image = Image.FromFile(IO.Path.Combine(IO.Path.GetDirectoryName(Application.ExecutablePath), "Ontop_Image.jpg"))
             End If
             FrmWait.Show()
             Application.DoEvents()

@@ -31,8 +31,7 @@ Partial Public Class FrmOrder1002
 
         ' img_path must name an existing file when this runs, because the Attachment constructor
         ' opens it. The attachment is added only to the seller's message, never to the customer's.
-        Dim attachment As System.Net.Mail.Attachment = Nothing
-        attachment = New System.Net.Mail.Attachment(img_path)
+        Dim attachment As New System.Net.Mail.Attachment(img_path)
         Dim msgfrom As String = ""
         Dim msg As String = ""
         Dim subjeccfrom As String = ""
@@ -310,11 +309,11 @@ Partial Public Class FrmOrder1002
         ' Runs before the writes on the same path, so the lines below follow whatever doClearText
         ' leaves.
         Call doClearText(info_path)
-        Call doWriteLine(info_path, txtname.Text.ToString)
-        Call doWriteLine(info_path, txtcompany.Text.ToString)
-        Call doWriteLine(info_path, txtphone.Text.ToString)
-        Call doWriteLine(info_path, txtemail.Text.ToString)
-        Call doWriteLine(info_path, txtaddress.Text.ToString)
+        Call doWriteLine(info_path, txtname.Text)
+        Call doWriteLine(info_path, txtcompany.Text)
+        Call doWriteLine(info_path, txtphone.Text)
+        Call doWriteLine(info_path, txtemail.Text)
+        Call doWriteLine(info_path, txtaddress.Text)
         If opt_english.Checked = True Then
             Call doWriteLine(info_path, "E")
         ElseIf opt_vietnam.Checked = True Then

@@ -43,13 +43,13 @@ Partial Public Class FrmOrder1002
     ''' startup folder of C:\App\bin gives C:\App\ORDER FORM\Information. This path sits beside the
     ''' executable's folder, not inside it.
     ''' </summary>
-    Dim info_path As String = System.IO.Path.GetDirectoryName(Application.StartupPath.ToString) & "\ORDER FORM\Information"
+    Dim info_path As String = System.IO.Path.GetDirectoryName(Application.StartupPath) & "\ORDER FORM\Information"
     ''' <summary>
     ''' Built from the same folders as info_path, so the updater is looked for in the parent of the
     ''' startup folder. Path.Combine gives the separator that Process.Start needs on each system.
     ''' Moving the executable one level deeper or shallower changes where both paths point.
     ''' </summary>
-    Public path_update As String = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(Application.StartupPath.ToString), "ORDER FORM", "AutoUpdate.exe")
+    Public path_update As String = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(Application.StartupPath), "ORDER FORM", "AutoUpdate.exe")
     Dim msgemail As String
 
     Dim view As Boolean

@@ -10,7 +10,7 @@ Public Class FrmWait
         Timerwait.Interval = 300
         caption = Me.Text
         ' FromFile throws if the image is missing beside the executable.
-        PictureBox1.Image = System.Drawing.Image.FromFile(System.IO.Path.Combine(System.IO.Path.GetDirectoryName(Application.ExecutablePath.ToString()), "Ontop_Image.jpg"))
+        PictureBox1.Image = System.Drawing.Image.FromFile(System.IO.Path.Combine(System.IO.Path.GetDirectoryName(Application.ExecutablePath), "Ontop_Image.jpg"))
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timerwait.Tick

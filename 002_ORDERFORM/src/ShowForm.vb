@@ -5,7 +5,7 @@ Module ShowForm
     ''' two of them, UBound is 1.
     ''' </summary>
     Function PrevInstance() As Boolean
-        If UBound(Process.GetProcessesByName((Process.GetCurrentProcess.ProcessName))) > 0 Then
+        If UBound(Process.GetProcessesByName(Process.GetCurrentProcess.ProcessName)) > 0 Then
             Return True
         Else
             Return False

@@ -223,8 +223,8 @@ Partial Public Class FrmOrder1002
     Private Sub CombCountries_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CombCountries.SelectedIndexChanged
         TxtShip.Text = TOTAL_SHIPPINGFEE()
         If opt_english.Checked = True Then
-            ' The form number is the ddMMyy date plus the first four letters of the country in
-            ' upper case, e.g. "Germany" adds "GERM".
+            ' The form number is the ddMMyy date plus the first four characters of the country in
+            ' upper case, trimmed; the entries start with a space, so " Germany - G " adds "GER".
             LblLabordercode.Text = "Form No:  " & (Format(Now.Date, "ddMMyy")) & (Trim(UCase(Strings.Left(CombCountries.Text, 4))))
             LblTimes.Text = "Today: " & Format(Now.Date, "dd/MM/yyyy")
         Else

@@ -134,12 +134,12 @@ Partial Public Class FrmOrder1002
         Else
             Call LOAD_ALL_ITEMS()
         End If
-        For Each OJB As Object In Me.ListItems.Items.Cast(Of Object).ToList()
+        For Each PRODUCT As Object In Me.ListItems.Items.Cast(Of Object).ToList()
             ' The code is taken as ITEM1 takes it.
-            Dim offers As String = " " & GET_FUNCTION(Trim(Replace(Strings.Left(CStr(OJB), 8), "-", " "))) & " "
+            Dim offers As String = " " & GET_FUNCTION(Trim(Replace(Strings.Left(CStr(PRODUCT), 8), "-", " "))) & " "
             For Each FUNC As Object In Me.ListFunction.CheckedItems
                 If Not offers.Contains(" " & Strings.Left(CStr(FUNC), 2) & " ") Then
-                    Me.ListItems.Items.Remove(OJB)
+                    Me.ListItems.Items.Remove(PRODUCT)
                     Exit For
                 End If
             Next

@@ -5,7 +5,7 @@ Partial Public Class FrmOrder1002
     ''' colours before reading the checked count, so any earlier choice is lost.
     ''' </summary>
     Private Sub ListItems_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListItems.SelectedIndexChanged
-        Dim OJB As Object
+        Dim PRODUCT As Object
         Dim iCount As Integer
         iCount = 1
         ' Cleared first so that a slot filled by an earlier, larger selection does not remain
@@ -76,32 +76,32 @@ Partial Public Class FrmOrder1002
             showFullScreen()
         ElseIf ListItems.CheckedIndices.Count = 1 Then
             ' Exactly one item is checked here, so the loop runs once.
-            For Each OJB In Me.ListItems.CheckedItems
-                Me.TextBoxItem1.Text = CStr(OJB)
+            For Each PRODUCT In Me.ListItems.CheckedItems
+                Me.TextBoxItem1.Text = CStr(PRODUCT)
             Next
             showMiniScreen()
         ElseIf ListItems.CheckedIndices.Count = 2 Then
             iCount = 1
             ' CheckedItems follows list order, not click order, so TextBoxItem1 always holds the
             ' checked item highest in the list.
-            For Each OJB In Me.ListItems.CheckedItems
+            For Each PRODUCT In Me.ListItems.CheckedItems
                 If iCount = 1 Then
-                    Me.TextBoxItem1.Text = CStr(OJB)
+                    Me.TextBoxItem1.Text = CStr(PRODUCT)
                 ElseIf iCount = 2 Then
-                    Me.TextBoxItem2.Text = CStr(OJB)
+                    Me.TextBoxItem2.Text = CStr(PRODUCT)
                 End If
                 iCount = iCount + 1
             Next
             showMiniScreen()
         ElseIf ListItems.CheckedIndices.Count = 3 Then
             iCount = 1
-            For Each OJB In Me.ListItems.CheckedItems
+            For Each PRODUCT In Me.ListItems.CheckedItems
                 If iCount = 1 Then
-                    Me.TextBoxItem1.Text = CStr(OJB)
+                    Me.TextBoxItem1.Text = CStr(PRODUCT)
                 ElseIf iCount = 2 Then
-                    Me.TextBoxItem2.Text = CStr(OJB)
+                    Me.TextBoxItem2.Text = CStr(PRODUCT)
                 ElseIf iCount = 3 Then
-                    Me.TextBoxItem3.Text = CStr(OJB)
+                    Me.TextBoxItem3.Text = CStr(PRODUCT)
                 End If
                 iCount = iCount + 1
             Next

@@ -13,7 +13,7 @@ Public Class FrmWait
         PictureBox1.Image = System.Drawing.Image.FromFile(System.IO.Path.Combine(System.IO.Path.GetDirectoryName(Application.ExecutablePath), "Ontop_Image.jpg"))
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timerwait.Tick
+    Private Sub Timerwait_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timerwait.Tick
         dev = dev + 15
         ' Values run 25, 40 ... 100; 115 resets to 10 without touching the bar, keeping it in
         ' range.
